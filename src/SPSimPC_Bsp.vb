@@ -209,13 +209,13 @@ Friend Class SPSimPC_Bsp
             typ = 66
         End If
 
-        adresse = Val(AdresseSing.Text)
-        StandDB = Val(DBNrSing.Text)
+        adresse = Conversion.Val(AdresseSing.Text)
+        StandDB = Conversion.Val(DBNrSing.Text)
 
         ' bit carries either the bit number (bit mode) or the width 8, 16 or 32. Gleitpunkt sends
         ' the same 32 as Doppelwort; the two differ only in how val is converted in this form.
         If Bitweise.Checked Then
-            bit = Val(Bitnummer.Text)
+            bit = Conversion.Val(Bitnummer.Text)
         End If
 
         If Byteweise.Checked Then
@@ -485,11 +485,11 @@ Friend Class SPSimPC_Bsp
             typ = 66 'DB = DB-Stelle
         End If
 
-        adresse = Val(AdresseSing.Text) ' Aufrufen vom Adressblock 
-        StandDB = Val(DBNrSing.Text)
+        adresse = Conversion.Val(AdresseSing.Text) ' Aufrufen vom Adressblock 
+        StandDB = Conversion.Val(DBNrSing.Text)
 
         If Bitweise.Checked Then
-            bit = Val(Bitnummer.Text) 'Aufrufen der BitInhalte (Bitweise)
+            bit = Conversion.Val(Bitnummer.Text) 'Aufrufen der BitInhalte (Bitweise)
         End If
 
         If Byteweise.Checked Then
@@ -514,7 +514,7 @@ Friend Class SPSimPC_Bsp
 
         ' Only bit 0 of the entered number counts, so 3 writes 1 and 2 writes 0.
         If Bitweise.Checked Then
-            val = Val(ValueSing.Text)
+            val = Conversion.Val(ValueSing.Text)
             val = val And (1) 'Zahlengrenze setzen und ausgeben
         End If
 
@@ -522,7 +522,7 @@ Friend Class SPSimPC_Bsp
             If (hex) Then
                 val = Convert.ToInt32(ValueSing.Text, 16)
             Else
-                val = Val(ValueSing.Text)
+                val = Conversion.Val(ValueSing.Text)
             End If
             ' Masking with 255 keeps the low byte, so 300 becomes 44 and -1 becomes 255.
             val = val And 255
@@ -532,7 +532,7 @@ Friend Class SPSimPC_Bsp
             If (hex) Then
                 val = Convert.ToInt32(ValueSing.Text, 16)
             Else
-                val = Val(ValueSing.Text)
+                val = Conversion.Val(ValueSing.Text)
             End If
             val = val And 65535
         End If
@@ -543,7 +543,7 @@ Friend Class SPSimPC_Bsp
                 ' becomes -1 and writes all bits set.
                 val = Convert.ToInt32(ValueSing.Text, 16)
             Else
-                val = Val(ValueSing.Text)
+                val = Conversion.Val(ValueSing.Text)
             End If
 
         End If
@@ -569,7 +569,7 @@ Friend Class SPSimPC_Bsp
         ' the count goes to bits 0 to 9 (val2 And 1023). The entered number is taken in ms, the
         ' same unit ReadSing shows.
         If (typ = 84) Then	'T Timer
-            val2 = Val(ValueSing.Text) ' val2 ist der Wert der den Thimer gesetzt wird
+            val2 = Conversion.Val(ValueSing.Text) ' val2 ist der Wert der den Thimer gesetzt wird
             If (val2 > 999000) Then
                 val2 = val2 / 10000
                 ZeitStufe = 3
@@ -600,7 +600,7 @@ Friend Class SPSimPC_Bsp
             ' This is the same read-modify-write as for the timer. The upper 6 bits of the current
             ' counter word (mask 64512) are kept, and the entered count fills the low 10 bits.
             ' Example: 1500 And 1023 = 476.
-            val3 = Val(ValueSing.Text)
+            val3 = Conversion.Val(ValueSing.Text)
             val3 = val3 And (1023)
             anz = PLC64.ReadVal(typ, adresse, StandDB, bit, val2)
             val2 = val2 And (64512)

@@ -213,7 +213,7 @@ namespace SPSimPC_Bsp
         public static Int32 DLLtyp()
         {
             // A return of 1 means a 32-bit library and 2 means a 64-bit library.
-            return PLC64.Dlltyp();
+            return PLC64.DLLtyp();
         }
     }
 
