@@ -573,17 +573,13 @@ Friend Class SPSimPC_Bsp
             If (val2 > 999000) Then
                 val2 = val2 / 10000
                 ZeitStufe = 3
-            End If
-            If (val2 > 99900) Then
+            ElseIf (val2 > 99900) Then
                 val2 = val2 / 1000
                 ZeitStufe = 2
-            End If
-            If (val2 > 9990) Then
+            ElseIf (val2 > 9990) Then
                 val2 = val2 / 100
                 ZeitStufe = 1
-            End If
-
-            If (val2 <= 9990) Then
+            ElseIf (val2 <= 9990) Then
                 val2 = val2 / 10
                 ZeitStufe = 0
             End If
