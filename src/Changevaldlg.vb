@@ -8,17 +8,17 @@ Friend Class Changevaldlg
 	Private OldValue As String
 	
 	''' <summary>
-	''' Cancel restores the value passed in, so Value reads unchanged. Hide keeps the form alive so
-	''' Value can still be read afterwards.
+	''' Cancel restores the value passed in, so Value reads unchanged. Setting DialogResult ends the
+	''' modal dialog but keeps the form alive, so Value can still be read afterwards.
 	''' </summary>
 	Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
         NewValue = OldValue
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
 	End Sub
 	
 	Private Sub OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OK.Click
         NewValue = NewVal.text
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
 	End Sub
 	
 	Public Property Value As String
