@@ -38,17 +38,22 @@ static unsigned short *word(int Typ, int nr)
     return 0;
 }
 
-/* Checks size and range of ReadVal / WriteVal; gives the byte and the count of bytes. */
-static unsigned char *place(int Typ, int nr, int DBNr, int size, int *count)
+/* The first of size bytes from byte nr of Typ's area, or 0 when they don't fit in it. */
+static unsigned char *range(int Typ, int nr, int DBNr, int size)
 {
     int length;
     unsigned char *bytes = area(Typ, DBNr, &length);
-    if (!bytes) return 0;
+    if (!bytes || size < 1 || nr < 0 || nr > length - size) return 0;
+    return bytes + nr;
+}
+
+/* Checks size and range of ReadVal / WriteVal; gives the byte and the count of bytes. */
+static unsigned char *place(int Typ, int nr, int DBNr, int size, int *count)
+{
     if (size >= 0 && size <= 7) *count = 1;
     else if (size == 8 || size == 16 || size == 32) *count = size / 8;
     else return 0;
-    if (nr < 0 || nr + *count > length) return 0;
-    return bytes + nr;
+    return range(Typ, nr, DBNr, *count);
 }
 
 int ReadVal(int Typ, int nr, int DBNr, int size, int *val)
@@ -79,14 +84,6 @@ int WriteVal(int Typ, int nr, int DBNr, int size, int val)
     }
     for (i = count - 1; i >= 0; i--, val = (int)((unsigned)val >> 8)) bytes[i] = (unsigned char)val;
     return 1;
-}
-
-static unsigned char *range(int Typ, int nr, int DBNr, int size)
-{
-    int length;
-    unsigned char *bytes = area(Typ, DBNr, &length);
-    if (!bytes || size < 1 || nr < 0 || nr > length - size) return 0;
-    return bytes + nr;
 }
 
 int ReadVals(int Typ, int nr, int DBNr, int size, unsigned char *Vals)

@@ -1,20 +1,21 @@
 Public Class EinzelneWerteTests
-    Private Shared Function ReadShown(form As SPSimPC_Bsp.SPSimPC_Bsp, area As RadioButton, width As RadioButton, nummer As Integer, Optional hex As Boolean = False) As String
-        area.PerformClick()
-        width.PerformClick()
-        form.CheckHex.Checked = hex
-        form.AdresseSing.Text = nummer.ToString()
-        form.ValueSing.Text = ""
-        Assert.Equal(0, Gui.ErrorBoxes(AddressOf form.ReadSing.PerformClick))
-        Return form.ValueSing.Text
-    End Function
-
-    Private Shared Sub WriteShown(form As SPSimPC_Bsp.SPSimPC_Bsp, area As RadioButton, width As RadioButton, nummer As Integer, value As String, Optional hex As Boolean = False)
+    ''' <summary>Chooses area, width, Nummer and Hex in Einzelne Werte and puts value into the value box.</summary>
+    Private Shared Sub Choose(form As SPSimPC_Bsp.SPSimPC_Bsp, area As RadioButton, width As RadioButton, nummer As Integer, value As String, hex As Boolean)
         area.PerformClick()
         width.PerformClick()
         form.CheckHex.Checked = hex
         form.AdresseSing.Text = nummer.ToString()
         form.ValueSing.Text = value
+    End Sub
+
+    Private Shared Function ReadShown(form As SPSimPC_Bsp.SPSimPC_Bsp, area As RadioButton, width As RadioButton, nummer As Integer, Optional hex As Boolean = False) As String
+        Choose(form, area, width, nummer, "", hex)
+        Assert.Equal(0, Gui.ErrorBoxes(AddressOf form.ReadSing.PerformClick))
+        Return form.ValueSing.Text
+    End Function
+
+    Private Shared Sub WriteShown(form As SPSimPC_Bsp.SPSimPC_Bsp, area As RadioButton, width As RadioButton, nummer As Integer, value As String, Optional hex As Boolean = False)
+        Choose(form, area, width, nummer, value, hex)
         Assert.Equal(0, Gui.ErrorBoxes(AddressOf form.WriteSing.PerformClick))
     End Sub
 
