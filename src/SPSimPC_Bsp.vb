@@ -70,7 +70,8 @@ Friend Class SPSimPC_Bsp
 		hex = checkHex3.Checked
 		j = 0
 		StandDB = Val(DBNr.Text)
-		' Requests up to 65535 bytes; Baustein holds 65536, so the whole request fits.
+		' Requests up to 65535 bytes; Baustein holds 65536, so the whole request fits. The library
+		' sets anzzu to the bytes it read; after a failed read the list stays empty.
 		anzzu = 65535
 		
 		anz = PLC64.ReadDB_S7(StandDB, Baustein, anzzu)
@@ -78,7 +79,7 @@ Friend Class SPSimPC_Bsp
 		
 		' The list index equals the byte offset within Baustein. WriteDBST relies on this when it
 		' copies List2 back item by item.
-		Do While (j < anzzu)
+		Do While (anz <> 0 AndAlso j < anzzu)
 			Dim value As String
 			
 			If (hex) Then
@@ -132,10 +133,12 @@ Friend Class SPSimPC_Bsp
         List1.Items.Clear()
 
 
-        If typ = 69 Or typ = 65 Or typ = 77 Or typ = 66 Then
+        ' A count beyond vals (2001 bytes) is not read and brings up the error box, and a failed
+        ' read leaves the list empty.
+        If (typ = 69 Or typ = 65 Or typ = 77 Or typ = 66) And anzza <= vals.Length Then
             anz = PLC64.ReadVals(typ, adresse, StandDB, anzza, vals)
 
-            Do While (j < anzza)
+            Do While (anz <> 0 AndAlso j < anzza)
                 Dim Value As String
                 z = vals(j)
                 If (hex) Then

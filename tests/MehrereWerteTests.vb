@@ -84,10 +84,13 @@ Public Class MehrereWerteTests
     End Sub
 
     <Fact>
-    Public Sub EmptyListOrCountZeroBringsUpTheErrorBox()
+    Public Sub EmptyListCountZeroOrCountPastTheAreaBringsUpTheErrorBoxAndNoEntries()
         Using form = Gui.Shown()
-            form.AnzahlMulti.Text = "0"
-            Assert.Equal(1, Gui.ErrorBoxes(AddressOf form.ReadMulti.PerformClick))
+            For Each count In {"0", "1500", "3000"}
+                form.AnzahlMulti.Text = count
+                Assert.Equal(1, Gui.ErrorBoxes(AddressOf form.ReadMulti.PerformClick))
+                Assert.Empty(form.List1.Items)
+            Next
             form.DBNr.Text = "1"
             form.List2.Items.Clear()
             Assert.Equal(1, Gui.ErrorBoxes(AddressOf form.WriteDBST.PerformClick))
