@@ -167,10 +167,10 @@ Friend Class SPSimPC_Bsp
 		Dim hex As Boolean
 		Dim Idx As Short
 		Dim val As Integer
-        Dim Sekunden As Integer
+        Dim Millisekunden As Integer
         Dim Zeit As String
-        Dim Zebra As Integer
-        Dim Ding As Integer
+        Dim Zaehlwert As Integer
+        Dim Zeitbasis As Integer
         Dim st As Single = 18.3
 
         Dim b As Byte() = New Byte(10) {}
@@ -179,9 +179,9 @@ Friend Class SPSimPC_Bsp
         bit = 0
         anz = 0
         val = 0
-        Sekunden = 0
-        Zebra = 0
-        Ding = 0
+        Millisekunden = 0
+        Zaehlwert = 0
+        Zeitbasis = 0
         Idx = 0
 
         hex = CheckHex.Checked
@@ -287,29 +287,29 @@ Friend Class SPSimPC_Bsp
         ' &H2064 gives base 2, so 1000 ms, and count 100, shown as 100000 ms. This runs after the
         ' width branches and overwrites ValueSing.
         If (typ = 84) Then	'T Timer (Type of time)
-            Zebra = val And 2047
-            Ding = val And 12288 'C bin (Wert) heißt: 12288
-            Ding = Ding \ 4096
+            Zaehlwert = val And 2047
+            Zeitbasis = val And 12288 'C bin (Wert) heißt: 12288
+            Zeitbasis = Zeitbasis \ 4096
 
             'Cases überprüfen welche Zahl in kombi von C(wert)000, aufkommt
-            If (Ding = 0) Then
-                Ding = 10 ' werte werden ergänzt
+            If (Zeitbasis = 0) Then
+                Zeitbasis = 10 ' werte werden ergänzt
             End If
-            If (Ding = 1) Then
-                Ding = 100
+            If (Zeitbasis = 1) Then
+                Zeitbasis = 100
             End If
-            If (Ding = 2) Then
-                Ding = 1000
+            If (Zeitbasis = 2) Then
+                Zeitbasis = 1000
             End If
-            If (Ding = 3) Then
-                Ding = 10000
+            If (Zeitbasis = 3) Then
+                Zeitbasis = 10000
             End If
 
-            Sekunden = Zebra * Ding
+            Millisekunden = Zaehlwert * Zeitbasis
 
             ' Str puts a leading space before a non-negative number, so the text reads like "
             ' 100000 ms".
-            Zeit = Str(Sekunden)	'Konvertierung
+            Zeit = Str(Millisekunden)	'Konvertierung
             Zeit = Zeit & " ms"
 
             ValueSing.Text = Zeit	'Aufruf bzw Ausgabe des Wertes Zeit
@@ -318,8 +318,8 @@ Friend Class SPSimPC_Bsp
         ' Counter words show only the low 11 bits (mask 2047) as a decimal number; the hex box
         ' plays no part here.
         If (typ = 90) Then 'Z Zähler abruf wie beim Timer
-            Zebra = val And 2047
-            Zeit = Str(Zebra)
+            Zaehlwert = val And 2047
+            Zeit = Str(Zaehlwert)
             Zeit = Zeit & " dez"
             ValueSing.Text = Zeit
         End If
@@ -438,7 +438,7 @@ Friend Class SPSimPC_Bsp
         Dim bits As Byte()
         Dim StandDB As Integer
         Dim bit As Integer
-        Dim Ding As Integer
+        Dim Zeitwort As Integer
         Dim hex As Boolean
         Dim b As Byte() = New Byte(10) {}
 
@@ -586,13 +586,13 @@ Friend Class SPSimPC_Bsp
                 val2 = val2 / 10
                 ZeitStufe = 0
             End If
-            Ding = ZeitStufe * 4096
-            Ding = Ding Or (val2 And 1023)
+            Zeitwort = ZeitStufe * 4096
+            Zeitwort = Zeitwort Or (val2 And 1023)
             ' The current timer word is read first so that bits 10, 11, 14 and 15 (mask 52224)
             ' keep their values; only the time base and the count are replaced.
             anz = PLC64.ReadVal(typ, adresse, StandDB, bit, val3) 'Ruft Funktion "ReadVal" auf
             val3 = val3 And (52224)
-            val = val3 Or Ding
+            val = val3 Or Zeitwort
         End If
 
         If (typ = 90) Then	'Z Zähler
