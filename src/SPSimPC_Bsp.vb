@@ -100,7 +100,6 @@ Friend Class SPSimPC_Bsp
 	
 	Private Sub ReadMulti_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ReadMulti.Click
         Dim StandDB As Integer
-        Dim z As Long
         Dim hex As Boolean
         Dim j As Short
         Dim typ As Integer
@@ -140,11 +139,10 @@ Friend Class SPSimPC_Bsp
 
             Do While (anz <> 0 AndAlso j < anzza)
                 Dim Value As String
-                z = vals(j)
                 If (hex) Then
-                    Value = z.ToString("X2")
+                    Value = vals(j).ToString("X2")
                 Else
-                    Value = z.ToString
+                    Value = vals(j).ToString
                 End If
                 List1.Items.Insert(j, Value) 'Wert soll in das List1 angefügt werden
                 j = j + 1
@@ -165,15 +163,13 @@ Friend Class SPSimPC_Bsp
         Dim StandDB As Integer
 		Dim bit As Integer
 		Dim hex As Boolean
-		Dim Idx As Short
 		Dim val As Integer
         Dim Millisekunden As Integer
         Dim Zeit As String
         Dim Zaehlwert As Integer
         Dim Zeitbasis As Integer
-        Dim st As Single = 18.3
+        Dim st As Single
 
-        Dim b As Byte() = New Byte(10) {}
         adresse = 0
         StandDB = 0
         bit = 0
@@ -182,7 +178,6 @@ Friend Class SPSimPC_Bsp
         Millisekunden = 0
         Zaehlwert = 0
         Zeitbasis = 0
-        Idx = 0
 
         hex = CheckHex.Checked
 
@@ -435,21 +430,17 @@ Friend Class SPSimPC_Bsp
         Dim typ As Integer 'Typ der Eingaben z.b Merker, Eingang, Ausgang
         Dim anz As Integer ' Anzahl der Inhalte also zb DB-Stelle 2 hat mehrere Einträge
 
-        Dim bits As Byte()
         Dim StandDB As Integer
         Dim bit As Integer
         Dim Zeitwort As Integer
         Dim hex As Boolean
-        Dim b As Byte() = New Byte(10) {}
+        Dim b As Byte()
 
         Dim val As Integer
         Dim valsingle As Single 'Elementvariable fürSingle (Gekommaten Werte 0 - 9 z.B Standart Gleitpunkt)
         Dim val2 As Integer
         Dim val3 As Integer
-        Dim Sekunden As Integer
         Dim ZeitStufe As Integer
-        Dim Zeit As Integer
-        Dim Zebra As Integer
 
         adresse = 0 'Adresse
         StandDB = 0 'StandDB- Nummer
@@ -459,10 +450,7 @@ Friend Class SPSimPC_Bsp
         valsingle = 0
         val2 = 0
         val3 = 0
-        Sekunden = 0
         ZeitStufe = 0
-        Zeit = 0
-        Zebra = 0
 
         hex = CheckHex.Checked 'Hex choice
         ' Hier findet das aussuchen des BuausteinTyps statt
